@@ -1,0 +1,56 @@
+Partial Friend Class DataEntryForm
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Label250 As System.Windows.Forms.Label
+    Public WithEvents Label249 As System.Windows.Forms.Label
+    Public WithEvents IkouUmComboBox2 As System.Windows.Forms.ComboBox
+    Public WithEvents Label248 As System.Windows.Forms.Label
+    Public WithEvents IkouUmComboBox As System.Windows.Forms.ComboBox
+    Public WithEvents Label247 As System.Windows.Forms.Label
+    Public WithEvents cmbEntyoIUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbSyutaruSVSCd2 As System.Windows.Forms.ComboBox
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents TeiinKbnHelpButton As System.Windows.Forms.Button
+    Public WithEvents cmdHaitiKBNHelp As System.Windows.Forms.Button
+    Public WithEvents cmdShisetuKBNHelp As System.Windows.Forms.Button
+    Public WithEvents cmdDaikiboUMHelp As System.Windows.Forms.Button
+    Public WithEvents cmbIryoRKUM As System.Windows.Forms.ComboBox
+    Public WithEvents Label257 As System.Windows.Forms.Label
+    Public WithEvents cmbHaichiIUM As System.Windows.Forms.ComboBox
+    Public WithEvents Label256 As System.Windows.Forms.Label
+    Public WithEvents cmbSyutaruJGSKBN As System.Windows.Forms.ComboBox
+    Public WithEvents Label255 As System.Windows.Forms.Label
+    Public WithEvents Label254 As System.Windows.Forms.Label
+    Public WithEvents YakanSkKbnComboBox As System.Windows.Forms.ComboBox
+    Public WithEvents Label253 As System.Windows.Forms.Label
+    Public WithEvents cmdTakiTeiinKBNHelp As System.Windows.Forms.Button
+    Public WithEvents cmdSougeiUMHelp As System.Windows.Forms.Button
+    Public WithEvents MokuUmHelpButton As System.Windows.Forms.Button
+    Public WithEvents txtMokuUM As System.Windows.Forms.TextBox
+    Public WithEvents cmdFSSHUMHelp As System.Windows.Forms.Button
+    Public WithEvents txtFSSHUM As System.Windows.Forms.TextBox
+    Public WithEvents TjkKbnHelpButton As System.Windows.Forms.Button
+    Public WithEvents KaiJoKpaKbnTextBox As System.Windows.Forms.TextBox
+    Public WithEvents KaiJoKpaKbnHelpButton As System.Windows.Forms.Button
+    Public WithEvents txtYakanSKRiSU As System.Windows.Forms.TextBox
+    Public WithEvents cmdYakanSKRiSUHelp As System.Windows.Forms.Button
+    Public WithEvents JyoukinKskhUmLabel As System.Windows.Forms.Label
+    Public WithEvents cmbJSTKKyodoUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKaishoTGenUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblJSTKKyodoUM As System.Windows.Forms.Label
+    Public WithEvents lblKaishoTGenUM As System.Windows.Forms.Label
+    Friend WithEvents _tabView_TabPage7 As System.Windows.Forms.TabPage
+    Public WithEvents SsChiikiUmComboBox As System.Windows.Forms.ComboBox
+    Public WithEvents SsChiikiUmLabel As System.Windows.Forms.Label
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Public WithEvents lblSabisuHaichiUM As System.Windows.Forms.Label
+    Public WithEvents cmbKSSabisuKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblKSSabisuKBN As System.Windows.Forms.Label
+    Public WithEvents cmbYakinSUM As System.Windows.Forms.ComboBox
+    Public WithEvents cmbHRodoJKBN As System.Windows.Forms.ComboBox
+    Public WithEvents cmbDaikiboKBN As System.Windows.Forms.ComboBox
+    Public WithEvents TecyakuJisekiComboBox As System.Windows.Forms.ComboBox
+    Public WithEvents cmbKKKunrenUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblKKKunrenUM As System.Windows.Forms.Label
+    Public WithEvents lblHRodoJKBN As System.Windows.Forms.Label
+End Class
