@@ -12,7 +12,7 @@ Partial Friend Class DataEntryForm
     ''' only a new handler with its own literal. A mouse click moves focus to the button first, so
     ''' the LostFocus handler of the field being edited runs before the help is shown.
     ''' </summary>
-    Private Sub cmdTJKKBNHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTJKKBNHelp.Click
+    Private Sub cmdTJKKBNHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TjkKbnHelpButton.Click
         ' The file name is a fixed literal and is not derived from any control, so renaming a
         ' control or this button leaves the name passed here unchanged.
         NSACOMGAM.gNSA_GamenHelp_Click(Me, g_strGamenExe, g_strGamenID_2, "txtTJKKBN.txt")
@@ -23,7 +23,7 @@ Partial Friend Class DataEntryForm
     ''' KaiJoKpaKbnTextBox (see txtKaiJoKPaKBN_LostFocus). The string must match the help file name,
     ''' not the control name.
     ''' </summary>
-    Private Sub cmdKaiJoKPaKBNHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdKaiJoKPaKBNHelp.Click
+    Private Sub cmdKaiJoKPaKBNHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KaiJoKpaKbnHelpButton.Click
         NSACOMGAM.gNSA_GamenHelp_Click(Me, g_strGamenExe, g_strGamenID_2, "txtKaiJoKPaKBN.txt")
     End Sub
 
@@ -73,7 +73,7 @@ Partial Friend Class DataEntryForm
         NSACOMGAM.gNSA_ComboBox_LostFocus(RTKComboBox)
     End Sub
 
-    Private Sub cmdSCGUMHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSCGUMHelp.Click
+    Private Sub cmdSCGUMHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScgHelpButton.Click
         NSACOMGAM.gNSA_GamenHelp_Click(Me, g_strGamenExe, g_strGamenID_2, "txtSCGUM.txt")
     End Sub
 
@@ -215,7 +215,7 @@ Partial Friend Class DataEntryForm
     ''' is now JinHaiTkumBox. The literal must match the help file name as it exists, whatever the
     ''' control is called.
     ''' </summary>
-    Private Sub cmdJinHaiTKUMHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdJinHaiTKUMHelp.Click
+    Private Sub cmdJinHaiTKUMHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JinHaiHelpButton.Click
         NSACOMGAM.gNSA_GamenHelp_Click(Me, g_strGamenExe, g_strGamenID_2, "cmbJinHaiTKUM.txt")
     End Sub
 

@@ -77,7 +77,7 @@ Partial Friend Class DataEntryForm
     '************************************
     'Helpeボタン(RegularWorkerTextBox)
     '************************************
-    Private Sub txtJyoukinKSKHUMHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtJyoukinKSKHUMHelp.Click
+    Private Sub txtJyoukinKSKHUMHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegularWorkerHelpButton.Click
         ' The help file keeps the field's older name txtJyoukinKSKHUM, not RegularWorkerTextBox.
         ' Renaming a control does not rename its help file, so leave this string unless the file
         ' is renamed as well.
@@ -199,7 +199,7 @@ Partial Friend Class DataEntryForm
     '************************************
     'Helpeボタン(JyoukinNumber)
     '************************************
-    Private Sub cmdJyoukinKSHSUHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdJyoukinKSHSUHelp.Click
+    Private Sub cmdJyoukinKSHSUHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JyoukinHelpButton.Click
         ' The help file keeps the name gcnJyoukinKSHSU even though the field it belongs to is now
         ' JyoukinNumber.
         Call gNSA_GamenHelp_Click(Me, ScreenConstants.g_strGamenExe, ScreenConstants.g_strGamenID_2, "gcnJyoukinKSHSU.txt")
@@ -295,14 +295,14 @@ Partial Friend Class DataEntryForm
     Private Sub cmbFKSyKaiKsUM_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FksKaiKsCombo.LostFocus
         Call gNSA_ComboBox_LostFocus(FksKaiKsCombo)
     End Sub
-    Private Sub cmdFKSyKaiKsUMHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFKSyKaiKsUMHelp.Click
+    Private Sub cmdFKSyKaiKsUMHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FksKaiKsHelpButton.Click
         ' Combo help files use the field's older cmb name, cmbFKSyKaiKsUM, not FksKaiKsCombo.
         Call gNSA_GamenHelp_Click(Me, ScreenConstants.g_strGamenExe, ScreenConstants.g_strGamenID_2, "cmbFKSyKaiKsUM.txt")
     End Sub
     Private Sub cmbFKSyKaiKs5KBN_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FksKaiKs5Combo.LostFocus
         Call gNSA_ComboBox_LostFocus(FksKaiKs5Combo)
     End Sub
-    Private Sub cmdFKSyKaiKs5KBNHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFKSyKaiKs5KBNHelp.Click
+    Private Sub cmdFKSyKaiKs5KBNHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FksKaiKs5HelpButton.Click
         ' This one likewise uses the older name cmbFKSyKaiKs5KBN, not FksKaiKs5Combo.
         Call gNSA_GamenHelp_Click(Me, ScreenConstants.g_strGamenExe, ScreenConstants.g_strGamenID_2, "cmbFKSyKaiKs5KBN.txt")
     End Sub

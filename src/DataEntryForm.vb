@@ -134,7 +134,7 @@ Partial Friend Class DataEntryForm
         gNSA_GamenHelp_Click(Me, ScreenConstants.g_strGamenExe, ScreenConstants.g_strGamenID_2, "txtHaitiKBN.txt")
 
     End Sub
-    Private Sub cmdTeiinKBNHelp_Click(sender As System.Object, e As System.EventArgs) Handles cmdTeiinKBNHelp.Click
+    Private Sub cmdTeiinKBNHelp_Click(sender As System.Object, e As System.EventArgs) Handles TeiinKbnHelpButton.Click
 
         gNSA_GamenHelp_Click(Me, ScreenConstants.g_strGamenExe, ScreenConstants.g_strGamenID_2, "txtTeiinKBN.txt")
 
@@ -154,7 +154,7 @@ Partial Friend Class DataEntryForm
         gNSA_GamenHelp_Click(Me, ScreenConstants.g_strGamenExe, ScreenConstants.g_strGamenID_2, "txtSougeiUM.txt")
 
     End Sub
-    Private Sub cmdMokuUMHelp_Click(sender As System.Object, e As System.EventArgs) Handles cmdMokuUMHelp.Click
+    Private Sub cmdMokuUMHelp_Click(sender As System.Object, e As System.EventArgs) Handles MokuUmHelpButton.Click
 
         gNSA_GamenHelp_Click(Me, ScreenConstants.g_strGamenExe, ScreenConstants.g_strGamenID_2, "txtMokuUM.txt")
 

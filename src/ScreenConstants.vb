@@ -35,7 +35,7 @@ Module ScreenConstants
             NSAA1AG00.ShowDialog()
         End If
         If g_strGamenID = g_strGamenID_1 Then
-            NSAA1AG01.ShowDialog()
+            OfficeChangeBasicInfoForm.ShowDialog()
         End If
         If g_strGamenID = g_strGamenID_2 Then
             DataEntryForm.ShowDialog()
