@@ -140,4 +140,7 @@ Partial Friend Class DataEntryForm
     Friend WithEvents Label147 As System.Windows.Forms.Label
     Friend WithEvents Label148 As System.Windows.Forms.Label
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents mnuOpt As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuOptNormalMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOptHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -812,6 +812,16 @@ Partial Class DataEntryForm
         Me.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ForeColor = System.Drawing.SystemColors.ControlLight
         Me.Location = New System.Drawing.Point(3, 22)
+        Me.mnuOpt = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.mnuOptNormalMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuOptHelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuOpt.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuOptNormalMenuItem, Me.mnuOptHelpMenuItem})
+        Me.mnuOpt.Name = "mnuOpt"
+        Me.mnuOptNormalMenuItem.Name = "mnuOptNormalMenuItem"
+        Me.mnuOptNormalMenuItem.Text = "通常モード"
+        Me.mnuOptHelpMenuItem.Name = "mnuOptHelpMenuItem"
+        Me.mnuOptHelpMenuItem.Text = "入力チェックモード"
+        Me.ContextMenuStrip = Me.mnuOpt
         Me.Name = "DataEntryForm"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual

@@ -58,7 +58,7 @@ Partial Friend Class DataEntryForm
     ''' Clears the help button and restores the minimize and maximize boxes. Windows Forms only
     ''' shows the help button when both boxes are off, so the two modes cannot be combined.
     ''' </summary>
-    Private Sub mnuOptNormalMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuOptNormalMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles mnuOptNormalMenuItem.Click
         Me.MinimizeBox = True
         Me.MaximizeBox = True
         Me.HelpButton = False
@@ -67,7 +67,7 @@ Partial Friend Class DataEntryForm
     ''' <summary>
     ''' Both boxes must be off here, or the help button set below will not appear in the title bar.
     ''' </summary>
-    Private Sub mnuOptHelpMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub mnuOptHelpMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles mnuOptHelpMenuItem.Click
         Me.MinimizeBox = False
         Me.MaximizeBox = False
         Me.HelpButton = True

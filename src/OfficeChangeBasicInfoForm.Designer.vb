@@ -830,6 +830,19 @@ Partial Class OfficeChangeBasicInfoForm
         Me.tabMEISAI.Size = New System.Drawing.Size(979, 505)
         Me.tabMEISAI.TabIndex = 49
         '
+        'mnuOpt
+        '
+        Me.mnuOpt = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.mnuOptNormalMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuOptHelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuOpt.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuOptNormalMenuItem, Me.mnuOptHelpMenuItem})
+        Me.mnuOpt.Name = "mnuOpt"
+        Me.mnuOptNormalMenuItem.Name = "mnuOptNormalMenuItem"
+        Me.mnuOptNormalMenuItem.Text = "通常モード"
+        Me.mnuOptHelpMenuItem.Name = "mnuOptHelpMenuItem"
+        Me.mnuOptHelpMenuItem.Text = "入力チェックモード"
+        Me.ContextMenuStrip = Me.mnuOpt
+        '
         'OfficeChangeBasicInfoForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
@@ -875,6 +888,9 @@ Partial Class OfficeChangeBasicInfoForm
     Public WithEvents cmdExec As System.Windows.Forms.Button
     Public WithEvents _tabView_TabPage0 As System.Windows.Forms.TabPage
     Friend WithEvents gcdIdouYMD As GrapeCity.Win.Editors.GcDateTime
+    Friend WithEvents mnuOpt As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuOptNormalMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOptHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents lblIdouYMD As System.Windows.Forms.Label
     Public WithEvents lblIdouKBN As System.Windows.Forms.Label
     Public WithEvents cmbIdouKBN As System.Windows.Forms.ComboBox

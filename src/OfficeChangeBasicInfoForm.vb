@@ -2,7 +2,7 @@ Friend Class OfficeChangeBasicInfoForm
     '****************************************
     '* メニューオプション　表示モード設定処理
     '****************************************
-    Private Sub mnuOptNormalMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuOptNormalMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOptNormalMenuItem.Click
         MinimizeBox = True
         MaximizeBox = True
         HelpButton = False
@@ -10,7 +10,7 @@ Friend Class OfficeChangeBasicInfoForm
     '****************************************
     '* メニューオプション　入力チェックモード設定処理
     '****************************************
-    Private Sub mnuOptHelpMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuOptHelpMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOptHelpMenuItem.Click
         ' WinForms shows the help button only when both MinimizeBox and MaximizeBox are False, so
         ' these three settings must change together.
         MinimizeBox = False
