@@ -111,23 +111,23 @@ Public Class ScreenTests
     <Fact>
     Public Sub DisplayMode_OnBasicInfo_SwitchesTheBoxes()
         Using screen As New OfficeChangeBasicInfoForm()
-            Assert.Same(screen.mnuOpt, screen.ContextMenuStrip)
-            screen.mnuOptHelpMenuItem.PerformClick()
-            Assert.Equal({False, False, True}, {screen.MinimizeBox, screen.MaximizeBox, screen.HelpButton})
-            screen.mnuOptNormalMenuItem.PerformClick()
-            Assert.Equal({True, True, False}, {screen.MinimizeBox, screen.MaximizeBox, screen.HelpButton})
+            AssertDisplayModes(screen, screen.mnuOpt, screen.mnuOptNormalMenuItem, screen.mnuOptHelpMenuItem)
         End Using
     End Sub
 
     <Fact>
     Public Sub DisplayMode_OnServiceInfo_SwitchesTheBoxes()
         Using screen As New DataEntryForm()
-            Assert.Same(screen.mnuOpt, screen.ContextMenuStrip)
-            screen.mnuOptHelpMenuItem.PerformClick()
-            Assert.Equal({False, False, True}, {screen.MinimizeBox, screen.MaximizeBox, screen.HelpButton})
-            screen.mnuOptNormalMenuItem.PerformClick()
-            Assert.Equal({True, True, False}, {screen.MinimizeBox, screen.MaximizeBox, screen.HelpButton})
+            AssertDisplayModes(screen, screen.mnuOpt, screen.mnuOptNormalMenuItem, screen.mnuOptHelpMenuItem)
         End Using
+    End Sub
+
+    Private Shared Sub AssertDisplayModes(ByVal screen As Form, ByVal menu As ContextMenuStrip, ByVal normal As ToolStripMenuItem, ByVal check As ToolStripMenuItem)
+        Assert.Same(menu, screen.ContextMenuStrip)
+        check.PerformClick()
+        Assert.Equal({False, False, True}, {screen.MinimizeBox, screen.MaximizeBox, screen.HelpButton})
+        normal.PerformClick()
+        Assert.Equal({True, True, False}, {screen.MinimizeBox, screen.MaximizeBox, screen.HelpButton})
     End Sub
 
     <Fact>
