@@ -82,10 +82,6 @@ Friend Module Ui
         Return text
     End Function
 
-    Public Function NoMessage() As Boolean
-        Return Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm")
-    End Function
-
     ''' <summary>Shows the tab page that holds the control, as a click on its tab does.</summary>
     Public Sub ShowPageOf(ByVal control As Control)
         Dim page As TabPage = TryCast(control.Parent, TabPage)
