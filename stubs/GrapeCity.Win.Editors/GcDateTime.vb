@@ -10,6 +10,7 @@ Namespace GrapeCity.Win.Editors
         Inherits EditBase
 
         Private Shared ReadOnly JapaneseCalendar As New JapaneseCalendar()
+        Private Shared ReadOnly JapaneseFormat As DateTimeFormatInfo = JapaneseDateFormat()
         Private _value As Date?
         Private _showing As Boolean
 
@@ -39,6 +40,12 @@ Namespace GrapeCity.Win.Editors
             MyBase.OnTextChanged(e)
         End Sub
 
+        Private Shared Function JapaneseDateFormat() As DateTimeFormatInfo
+            Dim japanese = CType(New CultureInfo("ja-JP").DateTimeFormat.Clone(), DateTimeFormatInfo)
+            japanese.Calendar = JapaneseCalendar
+            Return japanese
+        End Function
+
         Private Function HasDay() As Boolean
             Return Fields.Exists(Function(f) TypeOf f Is DateDayField)
         End Function
@@ -58,9 +65,7 @@ Namespace GrapeCity.Win.Editors
             For Each field As DateField In Fields
                 Select Case True
                     Case TypeOf field Is DateEraField
-                        Dim japanese = CType(New CultureInfo("ja-JP").DateTimeFormat.Clone(), DateTimeFormatInfo)
-                        japanese.Calendar = JapaneseCalendar
-                        shown.Append(japanese.GetEraName(JapaneseCalendar.GetEra(day)))
+                        shown.Append(JapaneseFormat.GetEraName(JapaneseCalendar.GetEra(day)))
                     Case TypeOf field Is DateEraYearField
                         shown.Append(JapaneseCalendar.GetYear(day).ToString("00"))
                     Case TypeOf field Is DateMonthField
