@@ -33,12 +33,15 @@ Module ScreenConstants
         ' matches, Main ends without showing any form.
         If g_strGamenID = g_strGamenID_0 Then
             NSAA1AG00.ShowDialog()
+            NSAA1AG00.Dispose()
         End If
         If g_strGamenID = g_strGamenID_1 Then
             OfficeChangeBasicInfoForm.ShowDialog()
+            OfficeChangeBasicInfoForm.Dispose()
         End If
         If g_strGamenID = g_strGamenID_2 Then
             DataEntryForm.ShowDialog()
+            DataEntryForm.Dispose()
         End If
     End Sub
 #End Region

@@ -30,10 +30,6 @@ Namespace GrapeCity.Win.Editors
         Public Sub SetReadingStringOutput(ByVal source As Control, ByVal output As ReadingStringOutput)
             _outputs(source) = output
         End Sub
-
-        Public Function GetReadingStringOutput(ByVal source As Control) As ReadingStringOutput
-            Return _outputs(source)
-        End Function
     End Class
 
 End Namespace

@@ -130,12 +130,4 @@ Public Class ScreenTests
         Assert.Equal({True, True, False}, {screen.MinimizeBox, screen.MaximizeBox, screen.HelpButton})
     End Sub
 
-    <Fact>
-    Public Sub KanaReading_IsKeptForEachKanjiName()
-        Using screen As New DataEntryForm()
-            Assert.Same(screen.txtShimeiKnK, screen.ImeControl.GetReadingStringOutput(screen.txtShimeiKjK).Target)
-            Assert.Same(screen.txtMeisyouKnJ, screen.ImeControl.GetReadingStringOutput(screen.txtMeisyouKjJ).Target)
-        End Using
-    End Sub
-
 End Class

@@ -47,13 +47,19 @@ Public Class StartTests
     <Fact>
     Public Sub End_ClosesTheScreen()
         Dim closed As Boolean = False
-        Ui.Run(Sub() ScreenConstants.Main({"0020"}),
+        Dim disposedWhenMainReturns As Boolean = False
+        Dim screen As DataEntryForm = Nothing
+        Ui.Run(Sub()
+                   ScreenConstants.Main({"0020"})
+                   disposedWhenMainReturns = screen.IsDisposed
+               End Sub,
                Sub()
-                   Dim screen As DataEntryForm = Ui.Screen(Of DataEntryForm)()
+                   screen = Ui.Screen(Of DataEntryForm)()
                    AddHandler screen.FormClosing, Sub() closed = True
                    screen.cmdEnd.PerformClick()
                End Sub)
         Assert.True(closed)
+        Assert.True(disposedWhenMainReturns)
     End Sub
 
 End Class
