@@ -1,6 +1,4 @@
-Imports GrapeCity.Win.Editors
-
-''' <summary>Jobs 3, 4, 6, 8, 9 and 10: opening a screen, tidying fields, clear, help, display mode, kana reading.</summary>
+''' <summary>Jobs 3, 4, 6, 8 and 9: opening a screen, tidying fields, clear, help, display mode.</summary>
 Public Class ScreenTests
 
     <Fact>
