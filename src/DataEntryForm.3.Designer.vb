@@ -261,7 +261,8 @@ Partial Class DataEntryForm
         Me.gcdIdouYMD.EditMode = GrapeCity.Win.Editors.EditMode.Manual
         IdouYMD_DateLiteralField61.Text = "年"
         IdouYMD_DateLiteralField62.Text = "月"
-        Me.gcdIdouYMD.Fields.AddRange(New GrapeCity.Win.Editors.Fields.DateField() {IdouYMD_DateEraField59, IdouYMD_DateLiteralField60, IdouYMD_DateEraYearField60, IdouYMD_DateLiteralField61, IdouYMD_DateMonthField60, IdouYMD_DateLiteralField62, IdouYMD_DateLiteralField63, IdouYMD_DateDayField60})
+        IdouYMD_DateLiteralField63.Text = "日"
+        Me.gcdIdouYMD.Fields.AddRange(New GrapeCity.Win.Editors.Fields.DateField() {IdouYMD_DateEraField59, IdouYMD_DateLiteralField60, IdouYMD_DateEraYearField60, IdouYMD_DateLiteralField61, IdouYMD_DateMonthField60, IdouYMD_DateLiteralField62, IdouYMD_DateDayField60, IdouYMD_DateLiteralField63})
         Me.gcdIdouYMD.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.gcdIdouYMD.Location = New System.Drawing.Point(163, 121)
         Me.gcdIdouYMD.Name = "gcdIdouYMD"

@@ -57,7 +57,7 @@ Public Class ScreenTests
                Sub()
                    Dim screen As DataEntryForm = Ui.Screen(Of DataEntryForm)()
                    Ui.Fill(screen, "gcdIdouYMD", "２０２４１２１５", "gcmYubinNoK", "１２３－４５６７", "RntTaiSt1Date", "201904", "gcnTeiin", "０２０", "JKaiDate", "2024135")
-                   Assert.Equal("令和 06年12月 15", screen.gcdIdouYMD.Text)
+                   Assert.Equal("令和 06年12月15日", screen.gcdIdouYMD.Text)
                    Assert.Equal(New Date(2024, 12, 15), screen.gcdIdouYMD.Value.Value)
                    Assert.Equal("123-4567", screen.gcmYubinNoK.Text)
                    Assert.Equal("平成 31年04月", screen.RntTaiSt1Date.Text)
