@@ -231,7 +231,8 @@ Partial Class OfficeChangeBasicInfoForm
         Me.gcdIdouYMD.EditMode = GrapeCity.Win.Editors.EditMode.Insert
         DateLiteralField2.Text = "年"
         DateLiteralField3.Text = "月"
-        Me.gcdIdouYMD.Fields.AddRange(New GrapeCity.Win.Editors.Fields.DateField() {DateEraField1, DateLiteralField1, DateEraYearField1, DateLiteralField2, DateMonthField1, DateLiteralField3, DateLiteralField4, DateDayField1})
+        DateLiteralField4.Text = "日"
+        Me.gcdIdouYMD.Fields.AddRange(New GrapeCity.Win.Editors.Fields.DateField() {DateEraField1, DateLiteralField1, DateEraYearField1, DateLiteralField2, DateMonthField1, DateLiteralField3, DateDayField1, DateLiteralField4})
         Me.gcdIdouYMD.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.gcdIdouYMD.Location = New System.Drawing.Point(173, 11)
         Me.gcdIdouYMD.Name = "gcdIdouYMD"
