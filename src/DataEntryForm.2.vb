@@ -47,11 +47,8 @@ Partial Friend Class DataEntryForm
         NSACOMGAM.gNSA_ComboBox_LostFocus(SKKComboBox)
     End Sub
 
-    ''' <summary>
-    ''' The handler keeps the cmbMKTSHKUM name but is wired to MktshAmountBox.
-    ''' </summary>
-    Private Sub cmbMKTSHKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MktshAmountBox.LostFocus
-        NSACOMGAM.gNSA_ComboBox_LostFocus(MktshAmountBox)
+    Private Sub cmbMKTSHKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbMKTSHKUM.LostFocus
+        NSACOMGAM.gNSA_ComboBox_LostFocus(cmbMKTSHKUM)
     End Sub
 
     ''' <summary>

@@ -36,8 +36,8 @@ Partial Class DataEntryForm
     Public WithEvents lblTSSKUM As System.Windows.Forms.Label
     Public WithEvents cmbSISTKUM As System.Windows.Forms.ComboBox
     Public WithEvents lblSISTKUM As System.Windows.Forms.Label
-    Public WithEvents MktshAmountBox As System.Windows.Forms.ComboBox
-    Public WithEvents MktshAmountLabel As System.Windows.Forms.Label
+    Public WithEvents cmbMKTSHKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblMKTSHKUM As System.Windows.Forms.Label
     Public WithEvents SskksAmountBox As System.Windows.Forms.ComboBox
     Public WithEvents SskksAmountLabel As System.Windows.Forms.Label
     Public WithEvents TkumBox As System.Windows.Forms.ComboBox

@@ -29,32 +29,32 @@ Partial Friend Class DataEntryForm
         Me.TkumLabel.TabIndex = 270
         Me.TkumLabel.Text = "単独型加算の有無"
         '
-        'MktshAmountBox
+        'cmbMKTSHKUM
         '
-        Me.MktshAmountBox.BackColor = System.Drawing.SystemColors.Window
-        Me.MktshAmountBox.Cursor = System.Windows.Forms.Cursors.Default
-        Me.MktshAmountBox.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MktshAmountBox.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.MktshAmountBox.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.MktshAmountBox.Location = New System.Drawing.Point(728, 190)
-        Me.MktshAmountBox.Name = "cmbMKTSHKUM"
-        Me.MktshAmountBox.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.MktshAmountBox.Size = New System.Drawing.Size(157, 21)
-        Me.MktshAmountBox.TabIndex = 112
+        Me.cmbMKTSHKUM.BackColor = System.Drawing.SystemColors.Window
+        Me.cmbMKTSHKUM.Cursor = System.Windows.Forms.Cursors.Default
+        Me.cmbMKTSHKUM.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.cmbMKTSHKUM.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.cmbMKTSHKUM.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.cmbMKTSHKUM.Location = New System.Drawing.Point(728, 190)
+        Me.cmbMKTSHKUM.Name = "cmbMKTSHKUM"
+        Me.cmbMKTSHKUM.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.cmbMKTSHKUM.Size = New System.Drawing.Size(157, 21)
+        Me.cmbMKTSHKUM.TabIndex = 112
         '
-        'MktshAmountLabel
+        'lblMKTSHKUM
         '
-        Me.MktshAmountLabel.AutoSize = True
-        Me.MktshAmountLabel.BackColor = System.Drawing.SystemColors.Control
-        Me.MktshAmountLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.MktshAmountLabel.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MktshAmountLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.MktshAmountLabel.Location = New System.Drawing.Point(530, 187)
-        Me.MktshAmountLabel.Name = "lblMKTSHKUM"
-        Me.MktshAmountLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.MktshAmountLabel.Size = New System.Drawing.Size(168, 26)
-        Me.MktshAmountLabel.TabIndex = 268
-        Me.MktshAmountLabel.Text = "目標工賃達成指導員配置" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            加算の有無 "
+        Me.lblMKTSHKUM.AutoSize = True
+        Me.lblMKTSHKUM.BackColor = System.Drawing.SystemColors.Control
+        Me.lblMKTSHKUM.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblMKTSHKUM.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblMKTSHKUM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblMKTSHKUM.Location = New System.Drawing.Point(530, 187)
+        Me.lblMKTSHKUM.Name = "lblMKTSHKUM"
+        Me.lblMKTSHKUM.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblMKTSHKUM.Size = New System.Drawing.Size(168, 26)
+        Me.lblMKTSHKUM.TabIndex = 268
+        Me.lblMKTSHKUM.Text = "目標工賃達成指導員配置" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            加算の有無 "
         '
         'SskksAmountBox
         '
