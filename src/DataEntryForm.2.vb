@@ -122,11 +122,8 @@ Partial Friend Class DataEntryForm
         NSACOMGAM.gNSA_ComboBox_LostFocus(cmbSroFtanGUM)
     End Sub
 
-    ''' <summary>
-    ''' The handler name cmbSSKKSKUM differs from the wired control SskksAmountBox.
-    ''' </summary>
-    Private Sub cmbSSKKSKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SskksAmountBox.LostFocus
-        NSACOMGAM.gNSA_ComboBox_LostFocus(SskksAmountBox)
+    Private Sub cmbSSKKSKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSSKKSKUM.LostFocus
+        NSACOMGAM.gNSA_ComboBox_LostFocus(cmbSSKKSKUM)
     End Sub
 
     Private Sub cmbSSTJKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSSTJKUM.LostFocus

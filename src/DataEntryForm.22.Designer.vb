@@ -38,8 +38,8 @@ Partial Class DataEntryForm
     Public WithEvents lblSISTKUM As System.Windows.Forms.Label
     Public WithEvents cmbMKTSHKUM As System.Windows.Forms.ComboBox
     Public WithEvents lblMKTSHKUM As System.Windows.Forms.Label
-    Public WithEvents SskksAmountBox As System.Windows.Forms.ComboBox
-    Public WithEvents SskksAmountLabel As System.Windows.Forms.Label
+    Public WithEvents cmbSSKKSKUM As System.Windows.Forms.ComboBox
+    Public WithEvents lblSSKKSKUM As System.Windows.Forms.Label
     Public WithEvents TkumBox As System.Windows.Forms.ComboBox
     Public WithEvents TkumLabel As System.Windows.Forms.Label
     Public WithEvents cmbSTKUM As System.Windows.Forms.ComboBox

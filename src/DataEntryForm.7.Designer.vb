@@ -56,32 +56,32 @@ Partial Friend Class DataEntryForm
         Me.lblMKTSHKUM.TabIndex = 268
         Me.lblMKTSHKUM.Text = "目標工賃達成指導員配置" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            加算の有無 "
         '
-        'SskksAmountBox
+        'cmbSSKKSKUM
         '
-        Me.SskksAmountBox.BackColor = System.Drawing.SystemColors.Window
-        Me.SskksAmountBox.Cursor = System.Windows.Forms.Cursors.Default
-        Me.SskksAmountBox.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SskksAmountBox.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.SskksAmountBox.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.SskksAmountBox.Location = New System.Drawing.Point(251, 189)
-        Me.SskksAmountBox.Name = "cmbSSKKSKUM"
-        Me.SskksAmountBox.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.SskksAmountBox.Size = New System.Drawing.Size(157, 21)
-        Me.SskksAmountBox.TabIndex = 111
+        Me.cmbSSKKSKUM.BackColor = System.Drawing.SystemColors.Window
+        Me.cmbSSKKSKUM.Cursor = System.Windows.Forms.Cursors.Default
+        Me.cmbSSKKSKUM.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.cmbSSKKSKUM.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.cmbSSKKSKUM.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.cmbSSKKSKUM.Location = New System.Drawing.Point(251, 189)
+        Me.cmbSSKKSKUM.Name = "cmbSSKKSKUM"
+        Me.cmbSSKKSKUM.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.cmbSSKKSKUM.Size = New System.Drawing.Size(157, 21)
+        Me.cmbSSKKSKUM.TabIndex = 111
         '
-        'SskksAmountLabel
+        'lblSSKKSKUM
         '
-        Me.SskksAmountLabel.AutoSize = True
-        Me.SskksAmountLabel.BackColor = System.Drawing.SystemColors.Control
-        Me.SskksAmountLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.SskksAmountLabel.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SskksAmountLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.SskksAmountLabel.Location = New System.Drawing.Point(44, 187)
-        Me.SskksAmountLabel.Name = "lblSSKKSKUM"
-        Me.SskksAmountLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.SskksAmountLabel.Size = New System.Drawing.Size(168, 26)
-        Me.SskksAmountLabel.TabIndex = 266
-        Me.SskksAmountLabel.Text = "就労支援関係研修修了" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            加算の有無 "
+        Me.lblSSKKSKUM.AutoSize = True
+        Me.lblSSKKSKUM.BackColor = System.Drawing.SystemColors.Control
+        Me.lblSSKKSKUM.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblSSKKSKUM.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblSSKKSKUM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblSSKKSKUM.Location = New System.Drawing.Point(44, 187)
+        Me.lblSSKKSKUM.Name = "lblSSKKSKUM"
+        Me.lblSSKKSKUM.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblSSKKSKUM.Size = New System.Drawing.Size(168, 26)
+        Me.lblSSKKSKUM.TabIndex = 266
+        Me.lblSSKKSKUM.Text = "就労支援関係研修修了" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            加算の有無 "
         '
         'cmbSISTKUM
         '
