@@ -4,8 +4,8 @@ Partial Friend Class DataEntryForm
     Public WithEvents lblSKSLackStYMD As Label
     Public WithEvents cmbSSSienUM As ComboBox
     Public WithEvents lblSSSienUM As Label
-    Public WithEvents StAssessmentCombo As ComboBox
-    Public WithEvents StAssessmentLabel As Label
+    Public WithEvents cmbSTAssUM As ComboBox
+    Public WithEvents lblSTAssUM As Label
     Public WithEvents cmbJJidoinUM As ComboBox
     Public WithEvents lblJJidoinUM As Label
     Public WithEvents lblFKKaizenKsUM As Label

@@ -17,12 +17,8 @@ Partial Friend Class DataEntryForm
         Call gNSA_ComboBox_LostFocus(cmbSSSienUM)
     End Sub
 
-    ''' <summary>
-    ''' Handler names follow the fields' older names. Only the Handles clause decides which control
-    ''' fires a handler, so StAssessmentCombo is bound here despite the cmbSTAssUM name.
-    ''' </summary>
-    Private Sub cmbSTAssUM_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StAssessmentCombo.LostFocus
-        Call gNSA_ComboBox_LostFocus(StAssessmentCombo)
+    Private Sub cmbSTAssUM_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSTAssUM.LostFocus
+        Call gNSA_ComboBox_LostFocus(cmbSTAssUM)
     End Sub
 
     Private Sub cmbJJidoinUM_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbJJidoinUM.LostFocus

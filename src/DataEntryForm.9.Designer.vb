@@ -57,8 +57,8 @@ Partial Class DataEntryForm
         Me._tabView_TabPage7.Controls.Add(Me.lblCTKKSienUM)
         Me._tabView_TabPage7.Controls.Add(Me.cmbSSSienUM)
         Me._tabView_TabPage7.Controls.Add(Me.lblSSSienUM)
-        Me._tabView_TabPage7.Controls.Add(Me.StAssessmentCombo)
-        Me._tabView_TabPage7.Controls.Add(Me.StAssessmentLabel)
+        Me._tabView_TabPage7.Controls.Add(Me.cmbSTAssUM)
+        Me._tabView_TabPage7.Controls.Add(Me.lblSTAssUM)
         Me._tabView_TabPage7.Controls.Add(Me.cmbJJidoinUM)
         Me._tabView_TabPage7.Controls.Add(Me.lblJJidoinUM)
         Me._tabView_TabPage7.Controls.Add(Me.cmbSSUM)
@@ -150,30 +150,30 @@ Partial Class DataEntryForm
         Me.lblSSSienUM.Size = New System.Drawing.Size(189, 13)
         Me.lblSSSienUM.TabIndex = 535
         Me.lblSSSienUM.Text = "社会生活支援特別加算の有無"
-        'StAssessmentCombo
-        Me.StAssessmentCombo.BackColor = System.Drawing.SystemColors.Window
-        Me.StAssessmentCombo.Cursor = System.Windows.Forms.Cursors.Default
-        Me.StAssessmentCombo.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.StAssessmentCombo.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.StAssessmentCombo.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.StAssessmentCombo.Location = New System.Drawing.Point(222, 396)
-        Me.StAssessmentCombo.MaxLength = 1
-        Me.StAssessmentCombo.Name = "cmbSTAssUM"
-        Me.StAssessmentCombo.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.StAssessmentCombo.Size = New System.Drawing.Size(157, 21)
-        Me.StAssessmentCombo.TabIndex = 223
-        'StAssessmentLabel
-        Me.StAssessmentLabel.AutoSize = True
-        Me.StAssessmentLabel.BackColor = System.Drawing.SystemColors.Control
-        Me.StAssessmentLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.StAssessmentLabel.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.StAssessmentLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.StAssessmentLabel.Location = New System.Drawing.Point(27, 393)
-        Me.StAssessmentLabel.Name = "lblSTAssUM"
-        Me.StAssessmentLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.StAssessmentLabel.Size = New System.Drawing.Size(168, 26)
-        Me.StAssessmentLabel.TabIndex = 533
-        Me.StAssessmentLabel.Text = "職場適応援助者養成研修" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "   修了者配置加算の有無"
+        'cmbSTAssUM
+        Me.cmbSTAssUM.BackColor = System.Drawing.SystemColors.Window
+        Me.cmbSTAssUM.Cursor = System.Windows.Forms.Cursors.Default
+        Me.cmbSTAssUM.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.cmbSTAssUM.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.cmbSTAssUM.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.cmbSTAssUM.Location = New System.Drawing.Point(222, 396)
+        Me.cmbSTAssUM.MaxLength = 1
+        Me.cmbSTAssUM.Name = "cmbSTAssUM"
+        Me.cmbSTAssUM.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.cmbSTAssUM.Size = New System.Drawing.Size(157, 21)
+        Me.cmbSTAssUM.TabIndex = 223
+        'lblSTAssUM
+        Me.lblSTAssUM.AutoSize = True
+        Me.lblSTAssUM.BackColor = System.Drawing.SystemColors.Control
+        Me.lblSTAssUM.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblSTAssUM.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblSTAssUM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblSTAssUM.Location = New System.Drawing.Point(27, 393)
+        Me.lblSTAssUM.Name = "lblSTAssUM"
+        Me.lblSTAssUM.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblSTAssUM.Size = New System.Drawing.Size(168, 26)
+        Me.lblSTAssUM.TabIndex = 533
+        Me.lblSTAssUM.Text = "職場適応援助者養成研修" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "   修了者配置加算の有無"
         'cmbJJidoinUM
         Me.cmbJJidoinUM.BackColor = System.Drawing.SystemColors.Window
         Me.cmbJJidoinUM.Cursor = System.Windows.Forms.Cursors.Default
