@@ -813,11 +813,8 @@ Partial Friend Class DataEntryForm
         NSACOMGAM.gNSA_ComboBox_LostFocus(cmbIryoKTSUM)
     End Sub
 
-    ''' <summary>
-    ''' The handler name cmbHKochiGKBN differs from the wired control LocationKindCombo.
-    ''' </summary>
-    Private Sub cmbHKochiGKBN_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles LocationKindCombo.LostFocus
-        NSACOMGAM.gNSA_ComboBox_LostFocus(LocationKindCombo)
+    Private Sub cmbHKochiGKBN_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHKochiGKBN.LostFocus
+        NSACOMGAM.gNSA_ComboBox_LostFocus(cmbHKochiGKBN)
     End Sub
 
     Private Sub cmbISyougaiUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbISyougaiUM.LostFocus

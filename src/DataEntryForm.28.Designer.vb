@@ -41,8 +41,8 @@ Partial Class DataEntryForm
     Public WithEvents cmbISyougaiUM As System.Windows.Forms.ComboBox
     Public WithEvents cmbYIryouJUM As System.Windows.Forms.ComboBox
     Public WithEvents lblYIryouJUM As System.Windows.Forms.Label
-    Public WithEvents LocationKindCombo As System.Windows.Forms.ComboBox
-    Public WithEvents LocationKindLabel As System.Windows.Forms.Label
+    Public WithEvents cmbHKochiGKBN As System.Windows.Forms.ComboBox
+    Public WithEvents lblHKochiGKBN As System.Windows.Forms.Label
     Public WithEvents cmbCKSidoinUM As System.Windows.Forms.ComboBox
     Public WithEvents lblCKSidoinUM As System.Windows.Forms.Label
     Public WithEvents lblSSUM As System.Windows.Forms.Label

@@ -65,8 +65,8 @@ Partial Class DataEntryForm
         Me._tabView_TabPage7.Controls.Add(Me.cmbISyougaiUM)
         Me._tabView_TabPage7.Controls.Add(Me.cmbYIryouJUM)
         Me._tabView_TabPage7.Controls.Add(Me.lblYIryouJUM)
-        Me._tabView_TabPage7.Controls.Add(Me.LocationKindCombo)
-        Me._tabView_TabPage7.Controls.Add(Me.LocationKindLabel)
+        Me._tabView_TabPage7.Controls.Add(Me.cmbHKochiGKBN)
+        Me._tabView_TabPage7.Controls.Add(Me.lblHKochiGKBN)
         Me._tabView_TabPage7.Controls.Add(Me.cmbCKSidoinUM)
         Me._tabView_TabPage7.Controls.Add(Me.lblCKSidoinUM)
         Me._tabView_TabPage7.Controls.Add(Me.lblSSUM)
@@ -246,30 +246,30 @@ Partial Class DataEntryForm
         Me.lblYIryouJUM.Size = New System.Drawing.Size(105, 26)
         Me.lblYIryouJUM.TabIndex = 525
         Me.lblYIryouJUM.Text = "要医療児者支援" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "体制加算の有無"
-        'LocationKindCombo
-        Me.LocationKindCombo.BackColor = System.Drawing.SystemColors.Window
-        Me.LocationKindCombo.Cursor = System.Windows.Forms.Cursors.Default
-        Me.LocationKindCombo.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.LocationKindCombo.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.LocationKindCombo.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.LocationKindCombo.Location = New System.Drawing.Point(222, 264)
-        Me.LocationKindCombo.MaxLength = 2
-        Me.LocationKindCombo.Name = "cmbHKochiGKBN"
-        Me.LocationKindCombo.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.LocationKindCombo.Size = New System.Drawing.Size(755, 21)
-        Me.LocationKindCombo.TabIndex = 217
-        'LocationKindLabel
-        Me.LocationKindLabel.AutoSize = True
-        Me.LocationKindLabel.BackColor = System.Drawing.SystemColors.Control
-        Me.LocationKindLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.LocationKindLabel.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.LocationKindLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.LocationKindLabel.Location = New System.Drawing.Point(27, 268)
-        Me.LocationKindLabel.Name = "lblHKochiGKBN"
-        Me.LocationKindLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.LocationKindLabel.Size = New System.Drawing.Size(119, 13)
-        Me.LocationKindLabel.TabIndex = 523
-        Me.LocationKindLabel.Text = "平均工賃月額区分"
+        'cmbHKochiGKBN
+        Me.cmbHKochiGKBN.BackColor = System.Drawing.SystemColors.Window
+        Me.cmbHKochiGKBN.Cursor = System.Windows.Forms.Cursors.Default
+        Me.cmbHKochiGKBN.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.cmbHKochiGKBN.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.cmbHKochiGKBN.ImeMode = System.Windows.Forms.ImeMode.Disable
+        Me.cmbHKochiGKBN.Location = New System.Drawing.Point(222, 264)
+        Me.cmbHKochiGKBN.MaxLength = 2
+        Me.cmbHKochiGKBN.Name = "cmbHKochiGKBN"
+        Me.cmbHKochiGKBN.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.cmbHKochiGKBN.Size = New System.Drawing.Size(755, 21)
+        Me.cmbHKochiGKBN.TabIndex = 217
+        'lblHKochiGKBN
+        Me.lblHKochiGKBN.AutoSize = True
+        Me.lblHKochiGKBN.BackColor = System.Drawing.SystemColors.Control
+        Me.lblHKochiGKBN.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblHKochiGKBN.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblHKochiGKBN.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblHKochiGKBN.Location = New System.Drawing.Point(27, 268)
+        Me.lblHKochiGKBN.Name = "lblHKochiGKBN"
+        Me.lblHKochiGKBN.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblHKochiGKBN.Size = New System.Drawing.Size(119, 13)
+        Me.lblHKochiGKBN.TabIndex = 523
+        Me.lblHKochiGKBN.Text = "平均工賃月額区分"
         'cmbCKSidoinUM
         Me.cmbCKSidoinUM.BackColor = System.Drawing.SystemColors.Window
         Me.cmbCKSidoinUM.Cursor = System.Windows.Forms.Cursors.Default
