@@ -590,7 +590,7 @@ Partial Class DataEntryForm
         Me._tabView_TabPage9.Controls.Add(Me.InformationLabel)
         Me._tabView_TabPage9.Controls.Add(Me.InformationCombo)
         Me._tabView_TabPage9.Controls.Add(Me.txtKojinoTUM)
-        Me._tabView_TabPage9.Controls.Add(Me.IndividualLabel)
+        Me._tabView_TabPage9.Controls.Add(Me.lblKojinoTUM)
         Me._tabView_TabPage9.Controls.Add(Me.txtSKosokuGUM)
         Me._tabView_TabPage9.Controls.Add(Me.KosokuLabel)
         Me._tabView_TabPage9.Controls.Add(Me.GyakutaiLabel)

@@ -55,19 +55,19 @@ Partial Class DataEntryForm
         Me.txtKojinoTUM.Size = New System.Drawing.Size(157, 20)
         Me.txtKojinoTUM.TabIndex = 278
         '
-        'IndividualLabel
+        'lblKojinoTUM
         '
-        Me.IndividualLabel.AutoSize = True
-        Me.IndividualLabel.BackColor = System.Drawing.SystemColors.Control
-        Me.IndividualLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.IndividualLabel.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.IndividualLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.IndividualLabel.Location = New System.Drawing.Point(531, 239)
-        Me.IndividualLabel.Name = "lblKojinoTUM"
-        Me.IndividualLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.IndividualLabel.Size = New System.Drawing.Size(182, 26)
-        Me.IndividualLabel.TabIndex = 515
-        Me.IndividualLabel.Text = "高次脳機能障害者" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "     　支援体制加算の有無"
+        Me.lblKojinoTUM.AutoSize = True
+        Me.lblKojinoTUM.BackColor = System.Drawing.SystemColors.Control
+        Me.lblKojinoTUM.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblKojinoTUM.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblKojinoTUM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblKojinoTUM.Location = New System.Drawing.Point(531, 239)
+        Me.lblKojinoTUM.Name = "lblKojinoTUM"
+        Me.lblKojinoTUM.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblKojinoTUM.Size = New System.Drawing.Size(182, 26)
+        Me.lblKojinoTUM.TabIndex = 515
+        Me.lblKojinoTUM.Text = "高次脳機能障害者" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "     　支援体制加算の有無"
         '
         'txtSKosokuGUM
         '

@@ -5,7 +5,7 @@ Partial Class DataEntryForm
     Public WithEvents cmbTanjikanRiyUM As System.Windows.Forms.ComboBox
     Public WithEvents lblDaikiboKBN As System.Windows.Forms.Label
     Public WithEvents lblTanjikanRiyoUM As System.Windows.Forms.Label
-    Public WithEvents ArrivalRecordLabel As System.Windows.Forms.Label
+    Public WithEvents lblTecyakuJiseki As System.Windows.Forms.Label
     Public WithEvents lblSuroTRKB As System.Windows.Forms.Label
     Public WithEvents lblShisyoCD As System.Windows.Forms.Label
     Public WithEvents txtShisyoCD As System.Windows.Forms.TextBox

@@ -93,7 +93,7 @@ Partial Class DataEntryForm
         Me._tabView_TabPage7.Controls.Add(Me.cmbTanjikanRiyUM)
         Me._tabView_TabPage7.Controls.Add(Me.lblDaikiboKBN)
         Me._tabView_TabPage7.Controls.Add(Me.lblTanjikanRiyoUM)
-        Me._tabView_TabPage7.Controls.Add(Me.ArrivalRecordLabel)
+        Me._tabView_TabPage7.Controls.Add(Me.lblTecyakuJiseki)
         Me._tabView_TabPage7.Controls.Add(Me.lblSuroTRKB)
         Me._tabView_TabPage7.Location = New System.Drawing.Point(4, 22)
         Me._tabView_TabPage7.Name = "_tabView_TabPage7"
@@ -636,17 +636,17 @@ Partial Class DataEntryForm
         Me.lblTanjikanRiyoUM.Size = New System.Drawing.Size(147, 13)
         Me.lblTanjikanRiyoUM.TabIndex = 372
         Me.lblTanjikanRiyoUM.Text = "短時間利用減算の有無"
-        'ArrivalRecordLabel
-        Me.ArrivalRecordLabel.AutoSize = True
-        Me.ArrivalRecordLabel.BackColor = System.Drawing.SystemColors.Control
-        Me.ArrivalRecordLabel.Cursor = System.Windows.Forms.Cursors.Default
-        Me.ArrivalRecordLabel.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ArrivalRecordLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ArrivalRecordLabel.Location = New System.Drawing.Point(549, 46)
-        Me.ArrivalRecordLabel.Name = "lblTecyakuJiseki"
-        Me.ArrivalRecordLabel.Size = New System.Drawing.Size(91, 13)
-        Me.ArrivalRecordLabel.TabIndex = 460
-        Me.ArrivalRecordLabel.Text = "就労定着実績"
+        'lblTecyakuJiseki
+        Me.lblTecyakuJiseki.AutoSize = True
+        Me.lblTecyakuJiseki.BackColor = System.Drawing.SystemColors.Control
+        Me.lblTecyakuJiseki.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblTecyakuJiseki.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblTecyakuJiseki.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblTecyakuJiseki.Location = New System.Drawing.Point(549, 46)
+        Me.lblTecyakuJiseki.Name = "lblTecyakuJiseki"
+        Me.lblTecyakuJiseki.Size = New System.Drawing.Size(91, 13)
+        Me.lblTecyakuJiseki.TabIndex = 460
+        Me.lblTecyakuJiseki.Text = "就労定着実績"
         'lblSuroTRKB
         Me.lblSuroTRKB.AutoSize = True
         Me.lblSuroTRKB.BackColor = System.Drawing.SystemColors.Control

@@ -10,7 +10,7 @@ Partial Friend Class DataEntryForm
     Public WithEvents InformationLabel As System.Windows.Forms.Label
     Public WithEvents InformationCombo As System.Windows.Forms.ComboBox
     Public WithEvents txtKojinoTUM As System.Windows.Forms.TextBox
-    Public WithEvents IndividualLabel As System.Windows.Forms.Label
+    Public WithEvents lblKojinoTUM As System.Windows.Forms.Label
     Public WithEvents txtSKosokuGUM As System.Windows.Forms.TextBox
     Public WithEvents KosokuLabel As System.Windows.Forms.Label
     Public WithEvents GyakutaiLabel As System.Windows.Forms.Label
