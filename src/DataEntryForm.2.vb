@@ -154,11 +154,8 @@ Partial Friend Class DataEntryForm
         NSACOMGAM.gNSA_ComboBox_LostFocus(cmbTankiUM)
     End Sub
 
-    ''' <summary>
-    ''' The handler name cmbCIkoTKKUM differs from the wired control PrimaryComboBox.
-    ''' </summary>
-    Private Sub cmbCIkoTKKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrimaryComboBox.LostFocus
-        NSACOMGAM.gNSA_ComboBox_LostFocus(PrimaryComboBox)
+    Private Sub cmbCIkoTKKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbCIkoTKKUM.LostFocus
+        NSACOMGAM.gNSA_ComboBox_LostFocus(cmbCIkoTKKUM)
     End Sub
 
     Private Sub cmbSJSisetuKBN_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSJSisetuKBN.LostFocus
@@ -470,11 +467,8 @@ Partial Friend Class DataEntryForm
         NSACOMGAM.gNSA_ComboBox_LostFocus(cmbYakanSUM)
     End Sub
 
-    ''' <summary>
-    ''' The handler name cmbYakHaiTKUM differs from the wired control SecondaryComboBox.
-    ''' </summary>
-    Private Sub cmbYakHaiTKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryComboBox.LostFocus
-        NSACOMGAM.gNSA_ComboBox_LostFocus(SecondaryComboBox)
+    Private Sub cmbYakHaiTKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbYakHaiTKUM.LostFocus
+        NSACOMGAM.gNSA_ComboBox_LostFocus(cmbYakHaiTKUM)
     End Sub
 
     Private Sub cmbKaiJoseiKUM_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbKaiJoseiKUM.LostFocus

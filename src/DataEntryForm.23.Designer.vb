@@ -1,8 +1,8 @@
 Partial Class DataEntryForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents PrimaryComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents SecondaryComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbCIkoTKKUM As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbYakHaiTKUM As System.Windows.Forms.ComboBox
     Public WithEvents TabPage5 As System.Windows.Forms.TabPage
     Public WithEvents GroupBox9 As System.Windows.Forms.GroupBox
     Public WithEvents ComboBox39 As System.Windows.Forms.ComboBox

@@ -561,8 +561,8 @@ Partial Friend Class DataEntryForm
         Me._tabView_TabPage3.Controls.Add(Me.cmdFSSHUMHelp)
         Me._tabView_TabPage3.Controls.Add(Me.YakHaiTkumLabel)
         Me._tabView_TabPage3.Controls.Add(Me.cmbSikaSSenHUM)
-        Me._tabView_TabPage3.Controls.Add(Me.PrimaryComboBox)
-        Me._tabView_TabPage3.Controls.Add(Me.SecondaryComboBox)
+        Me._tabView_TabPage3.Controls.Add(Me.cmbCIkoTKKUM)
+        Me._tabView_TabPage3.Controls.Add(Me.cmbYakHaiTKUM)
         Me._tabView_TabPage3.Controls.Add(Me.JinHaiTkumBox)
         Me._tabView_TabPage3.Controls.Add(Me.lblSikaSSenHUM)
         Me._tabView_TabPage3.Controls.Add(Me.CikoTkkumLabel)
@@ -663,21 +663,21 @@ Partial Friend Class DataEntryForm
         Me.cmbSikaSSenHUM.Size = New System.Drawing.Size(157, 21)
         Me.cmbSikaSSenHUM.TabIndex = 122
         '
-        'PrimaryComboBox
+        'cmbCIkoTKKUM
         '
-        Me.PrimaryComboBox.FormattingEnabled = True
-        Me.PrimaryComboBox.Location = New System.Drawing.Point(728, 318)
-        Me.PrimaryComboBox.Name = "PrimaryComboBox"
-        Me.PrimaryComboBox.Size = New System.Drawing.Size(157, 21)
-        Me.PrimaryComboBox.TabIndex = 121
+        Me.cmbCIkoTKKUM.FormattingEnabled = True
+        Me.cmbCIkoTKKUM.Location = New System.Drawing.Point(728, 318)
+        Me.cmbCIkoTKKUM.Name = "PrimaryComboBox"
+        Me.cmbCIkoTKKUM.Size = New System.Drawing.Size(157, 21)
+        Me.cmbCIkoTKKUM.TabIndex = 121
         '
-        'SecondaryComboBox
+        'cmbYakHaiTKUM
         '
-        Me.SecondaryComboBox.FormattingEnabled = True
-        Me.SecondaryComboBox.Location = New System.Drawing.Point(251, 317)
-        Me.SecondaryComboBox.Name = "SecondaryComboBox"
-        Me.SecondaryComboBox.Size = New System.Drawing.Size(157, 21)
-        Me.SecondaryComboBox.TabIndex = 120
+        Me.cmbYakHaiTKUM.FormattingEnabled = True
+        Me.cmbYakHaiTKUM.Location = New System.Drawing.Point(251, 317)
+        Me.cmbYakHaiTKUM.Name = "SecondaryComboBox"
+        Me.cmbYakHaiTKUM.Size = New System.Drawing.Size(157, 21)
+        Me.cmbYakHaiTKUM.TabIndex = 120
         '
         'JinHaiTkumBox
         '
